@@ -322,8 +322,15 @@ Public Class Form1
         Dim offsetY As Integer = 0
         Dim printFont As New Font("Courier New", 10)
 
+        ' Mono's printer graphics draw in points (1/72 inch) whatever the PageUnit, where .NET's
+        ' draw in hundredths of an inch.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            ev.Graphics.ScaleTransform(0.72, 0.72)
+        End If
+
         Try
-            Dim strFormat As New StringFormat
+            ' NoClip: Mono clips away all text drawn into a layout rectangle on a printer page.
+            Dim strFormat As New StringFormat(StringFormatFlags.NoClip)
             strFormat.Trimming = StringTrimming.EllipsisPath
             strFormat.LineAlignment = StringAlignment.Near
 
@@ -371,14 +378,14 @@ Public Class Form1
             Dim stringToPrint As String = Now.ToString
             rectf.X = ev.MarginBounds.Left
             rectf.Y = ev.MarginBounds.Bottom - printFont.GetHeight(ev.Graphics)
-            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, New StringFormat)
+            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, New StringFormat(StringFormatFlags.NoClip))
 
             rectf.X = ev.MarginBounds.Left + (ev.MarginBounds.Right - ev.MarginBounds.Left) / 2 - ev.Graphics.MeasureString(stringToPrint, printFont).Width / 2
-            ev.Graphics.DrawString(Me.Text, printFont, Brushes.Black, rectf, New StringFormat)
+            ev.Graphics.DrawString(Me.Text, printFont, Brushes.Black, rectf, New StringFormat(StringFormatFlags.NoClip))
 
             stringToPrint = "V" & My.Application.Info.Version.ToString(2)
             rectf.X = ev.MarginBounds.Right - ev.Graphics.MeasureString(stringToPrint, printFont).Width
-            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, New StringFormat)
+            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, New StringFormat(StringFormatFlags.NoClip))
 
             ev.HasMorePages = False
 
