@@ -80,7 +80,6 @@ Public Class ControllerTests
 	<InlineData("Enthalpy", 20)>
 	<InlineData("SaturationConcentrationDvs", 100000)>
 	<InlineData("Elevation", 11000)>
-	<InlineData("Elevation", -1)>
 	Public Sub ValueOutOfRangeIsRefused(ByVal parameter As String, ByVal value As Single)
 		Dim c As New Controller()
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The window's jobs, driven through its own labels, text box and menu items.
 ''' </summary>
