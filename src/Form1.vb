@@ -378,19 +378,24 @@ Public Class Form1
             Dim stringToPrint As String = Now.ToString
             rectf.X = ev.MarginBounds.Left
             rectf.Y = ev.MarginBounds.Bottom - printFont.GetHeight(ev.Graphics)
-            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, New StringFormat(StringFormatFlags.NoClip))
+            Dim footerFormat As New StringFormat(StringFormatFlags.NoClip)
+            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, footerFormat)
 
-            rectf.X = ev.MarginBounds.Left + (ev.MarginBounds.Right - ev.MarginBounds.Left) / 2 - ev.Graphics.MeasureString(stringToPrint, printFont).Width / 2
-            ev.Graphics.DrawString(Me.Text, printFont, Brushes.Black, rectf, New StringFormat(StringFormatFlags.NoClip))
+            rectf.X = ev.MarginBounds.Left + (ev.MarginBounds.Right - ev.MarginBounds.Left) / 2 - ev.Graphics.MeasureString(Me.Text, printFont).Width / 2
+            ev.Graphics.DrawString(Me.Text, printFont, Brushes.Black, rectf, footerFormat)
 
             stringToPrint = "V" & My.Application.Info.Version.ToString(2)
             rectf.X = ev.MarginBounds.Right - ev.Graphics.MeasureString(stringToPrint, printFont).Width
-            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, New StringFormat(StringFormatFlags.NoClip))
+            ev.Graphics.DrawString(stringToPrint, printFont, Brushes.Black, rectf, footerFormat)
+            footerFormat.Dispose()
+            strFormat.Dispose()
 
             ev.HasMorePages = False
 
         Catch ex As Exception
             MsgBox("Printing error")
+        Finally
+            printFont.Dispose()
         End Try
     End Sub
 

@@ -11,8 +11,9 @@ Namespace Calculation
 
 		Overrides Sub Calc()
 
-			' A NaN temperature leaves MetricResult at its previous value instead of clearing it.
-			If Not Single.IsNaN(Temperature) Then
+			If Single.IsNaN(Temperature) Then
+				MetricResult = Single.NaN
+			Else
 				MetricResult = GetSaturationPressureEw(Temperature)
 			End If
 

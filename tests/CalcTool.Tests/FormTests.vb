@@ -55,6 +55,11 @@ Public Class FormTests : Implements IDisposable
 		Type("900" & ChrW(27))
 		Assert.False(_Form.txtInput.Visible)
 		Assert.Equal("1013.25", _Form.lbl_resP.Text)
+
+		' NaN is a number to Single.Parse: no row may keep its result for the earlier temperature.
+		Click(_Form.lbl_resT)
+		Type("NaN" & ControlChars.Cr)
+		Assert.Equal("NaN", _Form.lbl_resWs.Text)
 	End Sub
 
 	<Fact>
