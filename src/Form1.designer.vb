@@ -104,16 +104,16 @@ Partial Class Form1
         Me.PressurePSIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripSeparator()
         Me.EnthalpyKJkgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EnthalpyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EnthalpyBTUlbToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator()
         Me.DensityPerVolumeGm3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DensityPerVolumeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DensityPerVolumeGrft3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripSeparator()
         Me.DensityPerWeightGkgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DensityPerWeightGrlbToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripSeparator()
         Me.LengthMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LenghtGtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LengthFtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ResetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -978,7 +978,7 @@ Partial Class Form1
         '
         'AdvancedToolStripMenuItem
         '
-        Me.AdvancedToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TemperatureCToolStripMenuItem, Me.TemperatureFToolStripMenuItem, Me.ToolStripMenuItem3, Me.PressureHPaToolStripMenuItem, Me.PressureInHgToolStripMenuItem, Me.PressurePSIToolStripMenuItem, Me.ToolStripMenuItem4, Me.EnthalpyKJkgToolStripMenuItem, Me.EnthalpyToolStripMenuItem, Me.ToolStripMenuItem5, Me.DensityPerVolumeGm3ToolStripMenuItem, Me.DensityPerVolumeToolStripMenuItem, Me.ToolStripMenuItem6, Me.DensityPerWeightGkgToolStripMenuItem, Me.DensityPerWeightGrlbToolStripMenuItem, Me.ToolStripMenuItem7, Me.LengthMToolStripMenuItem, Me.LenghtGtToolStripMenuItem})
+        Me.AdvancedToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TemperatureCToolStripMenuItem, Me.TemperatureFToolStripMenuItem, Me.ToolStripMenuItem3, Me.PressureHPaToolStripMenuItem, Me.PressureInHgToolStripMenuItem, Me.PressurePSIToolStripMenuItem, Me.ToolStripMenuItem4, Me.EnthalpyKJkgToolStripMenuItem, Me.EnthalpyBTUlbToolStripMenuItem, Me.ToolStripMenuItem5, Me.DensityPerVolumeGm3ToolStripMenuItem, Me.DensityPerVolumeGrft3ToolStripMenuItem, Me.ToolStripMenuItem6, Me.DensityPerWeightGkgToolStripMenuItem, Me.DensityPerWeightGrlbToolStripMenuItem, Me.ToolStripMenuItem7, Me.LengthMToolStripMenuItem, Me.LengthFtToolStripMenuItem})
         Me.AdvancedToolStripMenuItem.Name = "AdvancedToolStripMenuItem"
         Me.AdvancedToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.AdvancedToolStripMenuItem.Text = "Advanced"
@@ -1035,11 +1035,11 @@ Partial Class Form1
         Me.EnthalpyKJkgToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
         Me.EnthalpyKJkgToolStripMenuItem.Text = "Enthalpy kJ/kg"
         '
-        'EnthalpyToolStripMenuItem
+        'EnthalpyBTUlbToolStripMenuItem
         '
-        Me.EnthalpyToolStripMenuItem.Name = "EnthalpyToolStripMenuItem"
-        Me.EnthalpyToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.EnthalpyToolStripMenuItem.Text = "Enthalpy BTU/lb"
+        Me.EnthalpyBTUlbToolStripMenuItem.Name = "EnthalpyBTUlbToolStripMenuItem"
+        Me.EnthalpyBTUlbToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.EnthalpyBTUlbToolStripMenuItem.Text = "Enthalpy BTU/lb"
         '
         'ToolStripMenuItem5
         '
@@ -1054,11 +1054,11 @@ Partial Class Form1
         Me.DensityPerVolumeGm3ToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
         Me.DensityPerVolumeGm3ToolStripMenuItem.Text = "Density per volume g/m3"
         '
-        'DensityPerVolumeToolStripMenuItem
+        'DensityPerVolumeGrft3ToolStripMenuItem
         '
-        Me.DensityPerVolumeToolStripMenuItem.Name = "DensityPerVolumeToolStripMenuItem"
-        Me.DensityPerVolumeToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.DensityPerVolumeToolStripMenuItem.Text = "Density per volume  gr/ft3"
+        Me.DensityPerVolumeGrft3ToolStripMenuItem.Name = "DensityPerVolumeGrft3ToolStripMenuItem"
+        Me.DensityPerVolumeGrft3ToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.DensityPerVolumeGrft3ToolStripMenuItem.Text = "Density per volume  gr/ft3"
         '
         'ToolStripMenuItem6
         '
@@ -1092,11 +1092,11 @@ Partial Class Form1
         Me.LengthMToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
         Me.LengthMToolStripMenuItem.Text = "Elevation m"
         '
-        'LenghtGtToolStripMenuItem
+        'LengthFtToolStripMenuItem
         '
-        Me.LenghtGtToolStripMenuItem.Name = "LenghtGtToolStripMenuItem"
-        Me.LenghtGtToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.LenghtGtToolStripMenuItem.Text = "Elevation ft"
+        Me.LengthFtToolStripMenuItem.Name = "LengthFtToolStripMenuItem"
+        Me.LengthFtToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.LengthFtToolStripMenuItem.Text = "Elevation ft"
         '
         'ToolStripMenuItem2
         '
@@ -1341,16 +1341,16 @@ Partial Class Form1
     Friend WithEvents PressurePSIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents EnthalpyKJkgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EnthalpyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnthalpyBTUlbToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents DensityPerVolumeGm3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DensityPerVolumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DensityPerVolumeGrft3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents DensityPerWeightGkgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DensityPerWeightGrlbToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents LengthMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LenghtGtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LengthFtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
 

@@ -67,16 +67,16 @@ Public Class Form1
         PressurePSIToolStripMenuItem.Checked = _Controller.PressureUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English2
 
         EnthalpyKJkgToolStripMenuItem.Checked = _Controller.EnthalpyUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.Metric
-        EnthalpyToolStripMenuItem.Checked = _Controller.EnthalpyUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
+        EnthalpyBTUlbToolStripMenuItem.Checked = _Controller.EnthalpyUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
 
         DensityPerVolumeGm3ToolStripMenuItem.Checked = _Controller.ConcByVolumeUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.Metric
-        DensityPerVolumeToolStripMenuItem.Checked = _Controller.ConcByVolumeUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
+        DensityPerVolumeGrft3ToolStripMenuItem.Checked = _Controller.ConcByVolumeUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
 
         DensityPerWeightGkgToolStripMenuItem.Checked = _Controller.ConcByWeightUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.Metric
         DensityPerWeightGrlbToolStripMenuItem.Checked = _Controller.ConcByWeightUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
 
         LengthMToolStripMenuItem.Checked = _Controller.LengthUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.Metric
-        LenghtGtToolStripMenuItem.Checked = _Controller.LengthUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
+        LengthFtToolStripMenuItem.Checked = _Controller.LengthUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
 
         ' This runs before the bindings are refreshed, so the labels read values after the unit
         ' change.
@@ -263,7 +263,7 @@ Public Class Form1
         ApplyUnitSettings()
     End Sub
 
-    Private Sub EnthalpyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EnthalpyToolStripMenuItem.Click
+    Private Sub EnthalpyBTUlbToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EnthalpyBTUlbToolStripMenuItem.Click
         _Controller.EnthalpyUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
         ApplyUnitSettings()
     End Sub
@@ -273,7 +273,7 @@ Public Class Form1
         ApplyUnitSettings()
     End Sub
 
-    Private Sub DensityPerVolumeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DensityPerVolumeToolStripMenuItem.Click
+    Private Sub DensityPerVolumeGrft3ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DensityPerVolumeGrft3ToolStripMenuItem.Click
         _Controller.ConcByVolumeUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
         ApplyUnitSettings()
     End Sub
@@ -293,7 +293,7 @@ Public Class Form1
         ApplyUnitSettings()
     End Sub
 
-    Private Sub LenghtGtToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LenghtGtToolStripMenuItem.Click
+    Private Sub LengthFtToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LengthFtToolStripMenuItem.Click
         _Controller.LengthUnitHandler.Setting = CalcTool.Units.UnitBase.UnitMode.English
         ApplyUnitSettings()
     End Sub
@@ -317,7 +317,7 @@ Public Class Form1
         _PrintDocument.Print()
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs) Handles _PrintDocument.PrintPage
+    Private Sub _PrintDocument_PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs) Handles _PrintDocument.PrintPage
 
         Dim offsetY As Integer = 0
         Dim printFont As New Font("Courier New", 10)
