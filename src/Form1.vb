@@ -45,9 +45,7 @@ Public Class Form1
 
         Dim result As Single
 
-        Dim ok As Boolean = Single.TryParse(floatText, result)
-
-        Return ok
+        Return Single.TryParse(floatText, result)
     End Function
 
     ''' <summary>

@@ -48,7 +48,6 @@ Namespace Calculation
 			'** Saturation Vapour pressure dewpoint
 			Dim LogEw As Double
 			Dim Ew As Double
-			Dim SaturationPressureEwF As Single
 
 			Dim LocalTemperature As Double = 0.0#
 			Dim LocalTempC As Double = 0.0#
@@ -72,9 +71,8 @@ Namespace Calculation
 				+ Koeff_C6 * LocalTempC ^ 4 _
 				+ Koeff_C7
 			Ew = 10 ^ (LogEw) 'Saturation Vapor Pressure Ew is [hPa]
-			SaturationPressureEwF = CSng(Ew)
 
-			Return SaturationPressureEwF
+			Return CSng(Ew)
 
 		End Function
 

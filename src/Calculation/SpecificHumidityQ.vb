@@ -41,7 +41,7 @@ Namespace Calculation
 			'------------------------------------------------------------------
 
 			Dim Ep As Double
-			Dim Density As Double
+			Dim SpecificHumidity As Double
 			Dim Koeff_C1 As Double = -2.8923693 * 0.001 * 1000000.0# 'constant value for the calculation
 			Dim Koeff_C2 As Double = -2.892736 'extent of value used for constant K1
 			Dim Koeff_C3 As Double = -4.9369728 * 0.000001 * 1000 'constant value for the calculation
@@ -54,14 +54,13 @@ Namespace Calculation
 			Dim LocalPressure As Double = 0.0#
 			Dim Epsi As Double
 			Dim LocalRelHumi As Double = 0.0#
-			Dim SpecificHumidityqfF As Single
 			Dim LocalTEMP As Double = 0.0#
 			Dim LocalTempC As Double = 0.0#
 
 			' *** assign variables
 			Epsi = 0.0#
 			Ep = 0.0#
-			Density = 0.0#
+			SpecificHumidity = 0.0#
 
 			LocalPressure = Pressure	'Actual Pressure
 
@@ -91,9 +90,8 @@ Namespace Calculation
 
 			' This equals 621.97·e / (p − e + 0.62197·e). Example: e = 10 and p = 1000 give 1 /
 			' (990 / 6219.7 + 0.001) ≈ 6.24.
-			Density = 1.0# / ((LocalPressure - (Ep)) / ((Ep) * 621.97) + 0.001)
-			SpecificHumidityqfF = CSng(Density)
-			Return SpecificHumidityqfF
+			SpecificHumidity = 1.0# / ((LocalPressure - (Ep)) / ((Ep) * 621.97) + 0.001)
+			Return CSng(SpecificHumidity)
 
 		End Function
 
