@@ -31,9 +31,9 @@ Namespace Calculation
 		''' (Marolz 1986), with the same 273.16 offset.
 		''' </summary>
 		Protected Shared Function SaturationPressureOverWater(ByVal Temperature As Double) As Double
-			Dim LocalTempC As Double = Temperature + 273.16
-			Return 10 ^ (-2892.3693 / LocalTempC - 2.892736 * Math.Log10(LocalTempC) - 0.0049369728 * LocalTempC _
-				+ 0.000005606905 * LocalTempC ^ 2 - 0.000000004645869 * LocalTempC ^ 3 + 3.7874E-12 * LocalTempC ^ 4 _
+			Dim LocalTempK As Double = Temperature + 273.16
+			Return 10 ^ (-2892.3693 / LocalTempK - 2.892736 * Math.Log10(LocalTempK) - 0.0049369728 * LocalTempK _
+				+ 0.000005606905 * LocalTempK ^ 2 - 0.000000004645869 * LocalTempK ^ 3 + 3.7874E-12 * LocalTempK ^ 4 _
 				+ 19.4260451)
 		End Function
 

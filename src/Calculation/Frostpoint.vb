@@ -39,9 +39,9 @@ Namespace Calculation
 		''' every calculation here uses.
 		''' </summary>
 		Private Shared Function SaturationPressureOverIce(ByVal Temperature As Double) As Double
-			Dim LocalTempC As Double = Temperature + 273.16
-			Return Math.Exp(-6024.5282 / LocalTempC + 24.7219 + 0.010613868 * LocalTempC _
-				- 0.000013198825 * LocalTempC ^ 2 - 0.49382577 * Math.Log(LocalTempC))
+			Dim LocalTempK As Double = Temperature + 273.16
+			Return Math.Exp(-6024.5282 / LocalTempK + 24.7219 + 0.010613868 * LocalTempK _
+				- 0.000013198825 * LocalTempK ^ 2 - 0.49382577 * Math.Log(LocalTempK))
 		End Function
 
 	End Class

@@ -50,7 +50,7 @@ Namespace Calculation
 			Dim Ew As Double
 
 			Dim LocalTemperature As Double = 0.0#
-			Dim LocalTempC As Double = 0.0#
+			Dim LocalTempK As Double = 0.0#
 
 			'* Assign variables
 
@@ -60,15 +60,15 @@ Namespace Calculation
 
 			' Every calculation here uses the same 273.16 offset. Changing it in one place would
 			' make the results disagree.
-			LocalTempC = LocalTemperature + 273.16 'LocalTempC is the actual temperature in K
+			LocalTempK = LocalTemperature + 273.16 'LocalTempK is the actual temperature in K
 
 			'** Calculating Saturation Vapor Pressure over Water (Marolz 1986, staeube Nr. 44, p. 246)
-			LogEw = Koeff_C1 / LocalTempC _
-				+ Koeff_C2 * (Math.Log(LocalTempC) / Math.Log(10)) _
-				+ Koeff_C3 * LocalTempC _
-				+ Koeff_C4 * LocalTempC ^ 2 _
-				+ Koeff_C5 * LocalTempC ^ 3 _
-				+ Koeff_C6 * LocalTempC ^ 4 _
+			LogEw = Koeff_C1 / LocalTempK _
+				+ Koeff_C2 * (Math.Log(LocalTempK) / Math.Log(10)) _
+				+ Koeff_C3 * LocalTempK _
+				+ Koeff_C4 * LocalTempK ^ 2 _
+				+ Koeff_C5 * LocalTempK ^ 3 _
+				+ Koeff_C6 * LocalTempK ^ 4 _
 				+ Koeff_C7
 			Ew = 10 ^ (LogEw) 'Saturation Vapor Pressure Ew is [hPa]
 

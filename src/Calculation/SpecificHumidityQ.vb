@@ -55,7 +55,7 @@ Namespace Calculation
 			Dim Epsi As Double
 			Dim LocalRelHumi As Double = 0.0#
 			Dim LocalTEMP As Double = 0.0#
-			Dim LocalTempC As Double = 0.0#
+			Dim LocalTempK As Double = 0.0#
 
 			' *** assign variables
 			Epsi = 0.0#
@@ -68,15 +68,15 @@ Namespace Calculation
 
 			LocalRelHumi = Humidity 'Actual rel humidity
 
-			LocalTempC = LocalTEMP + 273.16 ' LocalTempC = Actual temp in Kelvin [K]
+			LocalTempK = LocalTEMP + 273.16 ' LocalTempK = Actual temp in Kelvin [K]
 
 			'***  Calculation of the saturation pressure from the Temperature dataloggingval
-			LogEpsi = Koeff_C1 / LocalTempC _
-				+ Koeff_C2 * (Math.Log(LocalTempC) / Math.Log(10)) _
-				+ Koeff_C3 * LocalTempC _
-				+ Koeff_C4 * LocalTempC ^ 2 _
-				+ Koeff_C5 * LocalTempC ^ 3 _
-				+ Koeff_C6 * LocalTempC ^ 4 _
+			LogEpsi = Koeff_C1 / LocalTempK _
+				+ Koeff_C2 * (Math.Log(LocalTempK) / Math.Log(10)) _
+				+ Koeff_C3 * LocalTempK _
+				+ Koeff_C4 * LocalTempK ^ 2 _
+				+ Koeff_C5 * LocalTempK ^ 3 _
+				+ Koeff_C6 * LocalTempK ^ 4 _
 				+ Koeff_C7
 			Epsi = 10 ^ (LogEpsi)
 

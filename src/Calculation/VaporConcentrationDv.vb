@@ -48,18 +48,18 @@ Namespace Calculation
 			Dim Koeff_C6 As Double = 3.7874E-12 ' 'constant value for the calculation
 			Dim Koeff_C7 As Double = 19.4260451  '	'constant value for the calculation
 
-			Dim LogE_pos As Double
+			Dim Ep As Double
 			Dim LogEw As Double
 			Dim Ew As Double
 			Dim Dv As Double
-			Dim LocalTempC As Double = 0.0#
+			Dim LocalTempK As Double = 0.0#
 			Dim LocalTemp As Double = 0.0#
 			Dim LocalRelHumi As Double = 0.0#
 
 			'* Assign Variables
 
 			Ew = 0.0#
-			LogE_pos = 0.0#
+			Ep = 0.0#
 			Dv = 0.0#
 
 
@@ -67,24 +67,24 @@ Namespace Calculation
 
 			LocalRelHumi = Humidity 'Actual Rel. humidity
 
-			LocalTempC = LocalTemp + 273.16 '	'Actual temperature in K
+			LocalTempK = LocalTemp + 273.16 '	'Actual temperature in K
 
 			'** Calculating Saturation Vapor Pressure over Water (Marolz 1986, staeube Nr. 44, p. 246)
-			LogEw = Koeff_C1 / LocalTempC _
-				+ Koeff_C2 * (Math.Log(LocalTempC) / Math.Log(10)) _
-				+ Koeff_C3 * LocalTempC _
-				+ Koeff_C4 * LocalTempC ^ 2 _
-				+ Koeff_C5 * LocalTempC ^ 3 _
-				+ Koeff_C6 * LocalTempC ^ 4 _
+			LogEw = Koeff_C1 / LocalTempK _
+				+ Koeff_C2 * (Math.Log(LocalTempK) / Math.Log(10)) _
+				+ Koeff_C3 * LocalTempK _
+				+ Koeff_C4 * LocalTempK ^ 2 _
+				+ Koeff_C5 * LocalTempK ^ 3 _
+				+ Koeff_C6 * LocalTempK ^ 4 _
 				+ Koeff_C7
 
 			Ew = 10 ^ (LogEw) 'Saturation Vapor Pressure Ew is [hPa]
 
 			'** Calculating Partial Vapor Pressure
-			LogE_pos = LocalRelHumi / 100 * Ew 'Partial vapor pressure
+			Ep = LocalRelHumi / 100 * Ew 'Partial vapor pressure
 
 			' Example: e = 10 and T = 293.16 K give 10 / (0.004616 × 293.16) ≈ 7.39.
-			Dv = LogE_pos / (Konst_R1 * LocalTempC)
+			Dv = Ep / (Konst_R1 * LocalTempK)
 
 			Return CSng(Dv)
 

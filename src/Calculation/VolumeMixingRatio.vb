@@ -18,7 +18,7 @@ Namespace Calculation
 			ElseIf Single.IsNaN(Pressure) Or Pressure < 0 Then
 				MetricResult = Single.NaN
 			Else
-				MetricResult = CSng(GetVolumeMixngRatio(Humidity, Temperature, Pressure))
+				MetricResult = CSng(GetVolumeMixingRatio(Humidity, Temperature, Pressure))
 			End If
 
 			DesiredResult = Me.Units.ToDesired(MetricResult)
@@ -33,7 +33,7 @@ Namespace Calculation
 			Return Nothing
 		End Function
 
-		Private Function GetVolumeMixngRatio(ByVal Humidity As Single, ByVal Temperature As Single, ByVal Pressure As Single) As Double
+		Private Function GetVolumeMixingRatio(ByVal Humidity As Single, ByVal Temperature As Single, ByVal Pressure As Single) As Double
 
 			' ----------------------------------------------------------------
 			' 'Volume Mixing Ratio
@@ -41,7 +41,7 @@ Namespace Calculation
 			'    Programm: Rechenlaufzeitigiebld
 			' ----------------------------------------------------------------
 
-			Dim LogE_pos As Double
+			Dim Ep As Double
 			Dim Koeff_C1 As Double = -2.8923693 * 0.001 * 1000000.0# '	'constant value for the calculation
 			Dim Koeff_C2 As Double = -2.892736 '	'extent of value used for constant K1
 			Dim Koeff_C3 As Double = -4.9369728 * 0.000001 * 1000 '	'constant value for the calculation
@@ -56,40 +56,40 @@ Namespace Calculation
 			Dim Ew As Double
 			Dim LocalRelHumi As Double = 0.0#
 			Dim LocalTemp As Double = 0.0#
-			Dim LocalTempC As Double = 0.0#
+			Dim LocalTempK As Double = 0.0#
 
 			'* Assign Variables
 
 			Ew = 0.0#
-			LogE_pos = 0.0#
+			Ep = 0.0#
 			Rw = 0.0#
 
 			Press = Pressure 'Atmospheric pressure
 			LocalTemp = Temperature 'Actual temperature
 			LocalRelHumi = Humidity 'Actual rel. humidity
-			LocalTempC = LocalTemp + 273.16 'Actual temperature in K
+			LocalTempK = LocalTemp + 273.16 'Actual temperature in K
 
 			'** Calculating Saturation Vapor Pressure over Water (Marolz 1986, staeube Nr. 44, p. 246)
-			LogEw = Koeff_C1 / LocalTempC _
-				+ Koeff_C2 * (Math.Log(LocalTempC) / Math.Log(10)) _
-				+ Koeff_C3 * LocalTempC _
-				+ Koeff_C4 * LocalTempC ^ 2 _
-				+ Koeff_C5 * LocalTempC ^ 3 _
-				+ Koeff_C6 * LocalTempC ^ 4 _
+			LogEw = Koeff_C1 / LocalTempK _
+				+ Koeff_C2 * (Math.Log(LocalTempK) / Math.Log(10)) _
+				+ Koeff_C3 * LocalTempK _
+				+ Koeff_C4 * LocalTempK ^ 2 _
+				+ Koeff_C5 * LocalTempK ^ 3 _
+				+ Koeff_C6 * LocalTempK ^ 4 _
 				+ Koeff_C7
 			Ew = 10 ^ (LogEw) 'Saturation Vapor Pressure Ew is [hPa]
 
 			'** Calculating Partial Vapor Pressure
-			LogE_pos = LocalRelHumi / 100 * Ew 'Partial vapor pressure
+			Ep = LocalRelHumi / 100 * Ew 'Partial vapor pressure
 
 			' A partial pressure above total pressure would make the denominator negative and the
 			' ratio meaningless, so NaN is returned instead.
-			If LogE_pos > Press Then
+			If Ep > Press Then
 				Return Double.NaN
 			End If
 
 			' Example: e = 10 and p = 1000 give 10 / (990 × 0.000001) ≈ 10101.
-			Rw = LogE_pos / ((Press - LogE_pos) * 0.000001) 'Ratio vapor volume concentration
+			Rw = Ep / ((Press - Ep) * 0.000001) 'Ratio vapor volume concentration
 
 			Return Rw
 
