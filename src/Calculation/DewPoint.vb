@@ -28,7 +28,7 @@ Namespace Calculation
 			' The bounds are the results at 0.001 %rh and at 100 %rh, so a dew point above the
 			' temperature is refused.
 			If value >= GetDewPoint(0.001, Temperature) And value <= Temperature Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetDewPoint(ByVal Humidity As Single, ByVal Temperature As Single) As Single

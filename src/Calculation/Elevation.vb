@@ -24,7 +24,7 @@ Namespace Calculation
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' The bounds are the heights of 1013.25 and 230 hPa, the range the controller searches.
 			If value >= GetElevation(1013.25) And value <= GetElevation(230) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetElevation(ByVal Pressure As Single) As Single

@@ -28,7 +28,7 @@ Namespace Calculation
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' Only the lower bound, dry air, is checked here. The controller sets the upper bound.
 			If value >= GetEnthalpy(0, Temperature, Pressure) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetEnthalpy(ByVal Humidity As Single, ByVal Temperature As Single, ByVal Pressure As Single) As Single

@@ -27,7 +27,7 @@ Namespace Calculation
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' The bounds are the results at 0.001 %rh and at 100 %rh for the current temperature.
 			If value >= GetFrostpoint(0.001, Temperature) And value <= GetFrostpoint(100, Temperature) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetFrostpoint(ByVal Humidity As Single, ByVal Temperature As Single) As Single

@@ -27,7 +27,7 @@ Namespace Calculation
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' Only the lower bound is checked here. The controller sets the upper bound.
 			If value >= 0 Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		''' <summary>

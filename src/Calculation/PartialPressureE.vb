@@ -26,7 +26,7 @@ Namespace Calculation
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' The upper bound is the saturation pressure at the current temperature.
 			If value >= 0 And value <= PartialPressure(100, Temperature) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 	End Class

@@ -29,7 +29,7 @@ Namespace Calculation
 
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' Its label has no Tag, so no value is ever entered for it.
-			Return Nothing
+			Return False
 		End Function
 
 	End Class

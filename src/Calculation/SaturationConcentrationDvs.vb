@@ -25,7 +25,7 @@ Namespace Calculation
 			' The bounds are the results at −100 and 300, the temperature range the controller
 			' searches.
 			If value >= GetSaturationConcentration(-100) And value <= GetSaturationConcentration(300) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetSaturationConcentration(ByVal Temperature As Single) As Single

@@ -24,9 +24,8 @@ Namespace Calculation
 		Public Overrides Function CheckValue(ByVal value As Single) As Boolean
 			' The upper bound is the pressure at 300, the top of the temperature range the
 			' controller accepts, so any value that passes can be solved for a temperature.
-			' Nothing converts to False.
 			If value >= 0 And value <= GetSaturationPressureEw(300) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetSaturationPressureEw(ByVal Temperature As Single) As Single

@@ -28,7 +28,7 @@ Namespace Calculation
 			' The upper bound is the result at 100 %rh for the current temperature and pressure.
 			' If that result is NaN, every comparison is false and all values fail.
 			If value >= 0 And value <= GetSHfromRelHumi(100, Temperature, Pressure) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetSHfromRelHumi(ByVal Humidity As Single, ByVal Temperature As Single, _

@@ -27,7 +27,7 @@ Namespace Calculation
 			' The upper bound is the result at 100 %rh for the current temperature. Pressure plays
 			' no part in it.
 			If value >= 0 And value <= GetVaporConcentration(100, Temperature) Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetVaporConcentration(ByVal Humidity As Single, ByVal Temperature As Single) As Single

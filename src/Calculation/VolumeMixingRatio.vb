@@ -30,7 +30,7 @@ Namespace Calculation
 			' evaluating this result at the humidity where partial pressure reaches total
 			' pressure.
 			If value >= 0 Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetVolumeMixingRatio(ByVal Humidity As Single, ByVal Temperature As Single, ByVal Pressure As Single) As Double

@@ -30,7 +30,7 @@ Namespace Calculation
 			' temperature itself. Both are metric, because the controller converts before
 			' checking.
 			If value >= GetWetBulb(0.001, Temperature, Pressure) And value <= Temperature Then Return True
-			Return Nothing
+			Return False
 		End Function
 
 		Private Function GetWetBulb(ByVal Humidity As Single, ByVal Temperature As Single, ByVal Pressure As Single) As Single
